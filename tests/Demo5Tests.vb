@@ -4,7 +4,7 @@ Public Class Demo5Tests
 
     ' Types text into row 1 to 4 of a shown form and presses that row's "output" button. Returns what
     ' the stand-in printed; message gets the text of the message box that the click opened, which the
-    ' test closes itself, or Nothing when none opened.
+    ' test closes itself (the text is read from Mono's message box form), or Nothing when none opened.
     Private Shared Function Output(ByVal form As Demo5, ByVal row As Integer, ByVal text As String, ByRef message As String) As String
         Dim shown As String = Nothing
         Dim closer As New Timer With {.Interval = 50}
@@ -58,6 +58,7 @@ Public Class Demo5Tests
         End Using
     End Sub
 
+    ' -5 giving -16384 is checked by the test above.
     <Theory>
     <InlineData(2, "10", 32767)>
     <InlineData(4, "-10", -32768)>
