@@ -12,8 +12,6 @@ Public Class Demo5
         Application.Run(New Demo5)
     End Sub
 
-    Private temp_int16 As Short
-    Private temp_int32 As Int32
     Private is_try_ok As Byte
     Private temp_single As Single
 
