@@ -83,9 +83,9 @@ Public Class Demo5
     ''' </summary>
     Private Function convert_87024(ByVal float_val As Single) As Short
         If float_val = 10.0 Then
-            convert_87024 = &H7FFF
+            convert_87024 = Short.MaxValue
         ElseIf float_val = -10.0 Then
-            convert_87024 = -32768
+            convert_87024 = Short.MinValue
         ElseIf (float_val >= 0.0) And (float_val < 10.0) Then
             convert_87024 = Convert.ToInt16(float_val * 3276.7)
         ElseIf (float_val < 0.0) And (float_val > -10.0) Then
