@@ -29,7 +29,7 @@ Public Class Demo5
         ' from convert_87024.
         If check_87024(temp_single) = 0 Then Return
         ' Register 1 matches the read-only Addr1 box; buttons 2 to 4 use registers 2 to 4.
-        Quicker.UserShare.UserSetReg_Short(Convert.ToUInt16(1), CInt(convert_87024(temp_single)))
+        Quicker.UserShare.UserSetReg_Short(1, convert_87024(temp_single))
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         is_try_ok = 1
@@ -41,7 +41,7 @@ Public Class Demo5
         End Try
         If is_try_ok = 0 Then Return
         If check_87024(temp_single) = 0 Then Return
-        Quicker.UserShare.UserSetReg_Short(Convert.ToUInt16(2), CInt(convert_87024(temp_single)))
+        Quicker.UserShare.UserSetReg_Short(2, convert_87024(temp_single))
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         is_try_ok = 1
@@ -53,7 +53,7 @@ Public Class Demo5
         End Try
         If is_try_ok = 0 Then Return
         If check_87024(temp_single) = 0 Then Return
-        Quicker.UserShare.UserSetReg_Short(Convert.ToUInt16(3), CInt(convert_87024(temp_single)))
+        Quicker.UserShare.UserSetReg_Short(3, convert_87024(temp_single))
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         is_try_ok = 1
@@ -65,7 +65,7 @@ Public Class Demo5
         End Try
         If is_try_ok = 0 Then Return
         If check_87024(temp_single) = 0 Then Return
-        Quicker.UserShare.UserSetReg_Short(Convert.ToUInt16(4), CInt(convert_87024(temp_single)))
+        Quicker.UserShare.UserSetReg_Short(4, convert_87024(temp_single))
     End Sub
     ''' <summary>
     ''' Returns 1 for -10 to +10, both ends included; otherwise shows a message and returns 0.
